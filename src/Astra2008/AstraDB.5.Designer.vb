@@ -73,7 +73,7 @@ Partial Public Class AstraDB
                 Try 
                     Return CType(Me(Me._signsTable.ConsigliAlimentariColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(StringHelpers.DecodeBase64Text(""), e)
+                    Throw New Global.System.Data.StrongTypingException(StringHelpers.DecodeBase64Text("VABoAGUAIAB2AGEAbAB1AGUAIABmAG8AcgAgAGMAbwBsAHUAbQBuACAAJwBDAG8AbgBzAGkAZwBsAGkAQQBsAGkAbQBlAG4AdABhAHIAaQAnACAAaQBuACAAdABhAGIAbABlACAAJwBTAGkAZwBuAHMAJwAgAGkAcwAgAEQAQgBOAHUAbABsAC4A"), e)
                 End Try
             End Get
             Set
@@ -511,19 +511,19 @@ Partial Public Class AstraDB
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function GetSignToSignRowsBySigns_SignToSign1() As SignToSignRow()
-            If (Me.Table.ChildRelations(StringHelpers.DecodeBase64Text("")) Is Nothing) Then
+            If (Me.Table.ChildRelations(StringHelpers.DecodeBase64Text("UwBpAGcAbgBzAF8AUwBpAGcAbgBUAG8AUwBpAGcAbgAxAA==")) Is Nothing) Then
                 Return New SignToSignRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations(StringHelpers.DecodeBase64Text(""))),SignToSignRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations(StringHelpers.DecodeBase64Text("UwBpAGcAbgBzAF8AUwBpAGcAbgBUAG8AUwBpAGcAbgAxAA=="))),SignToSignRow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function GetSignToSignRowsBySigns_SignToSign11() As SignToSignRow()
-            If (Me.Table.ChildRelations(StringHelpers.DecodeBase64Text("")) Is Nothing) Then
+            If (Me.Table.ChildRelations(StringHelpers.DecodeBase64Text("UwBpAGcAbgBzAF8AUwBpAGcAbgBUAG8AUwBpAGcAbgAxADEA")) Is Nothing) Then
                 Return New SignToSignRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations(StringHelpers.DecodeBase64Text(""))),SignToSignRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations(StringHelpers.DecodeBase64Text("UwBpAGcAbgBzAF8AUwBpAGcAbgBUAG8AUwBpAGcAbgAxADEA"))),SignToSignRow())
             End If
         End Function
     End Class
@@ -588,7 +588,7 @@ Partial Public Class AstraDB
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = StringHelpers.DecodeBase64Text("")
+            Me.TableName = StringHelpers.DecodeBase64Text("UwBpAGcAbgBUAG8AUwBpAGcAbgA=")
             Me.BeginInit
             Me.BuildColumns
             Me.EndInit

@@ -405,13 +405,13 @@ Partial Public Class AstraDB
         Me._objectObjectInHouseRelation = Me.Relations(StringHelpers.DecodeBase64Text("ewBCADEARgA2AEMAMABEADIALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
         Me._objectObjectInSignRelation = Me.Relations(StringHelpers.DecodeBase64Text("ewBCADEARgA2AEMAMABEADMALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
         Me._signObjectInSignRelation = Me.Relations(StringHelpers.DecodeBase64Text("ewBCADEARgA2AEMAMABEADkALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
-        Me._signSignToSign1Relation = Me.Relations("")
-        Me._signSignToSign2Relation = Me.Relations("")
+        Me._signSignToSign1Relation = Me.Relations(StringHelpers.DecodeBase64Text("UwBpAGcAbgBzAF8AUwBpAGcAbgBUAG8AUwBpAGcAbgAxAA=="))
+        Me._signSignToSign2Relation = Me.Relations(StringHelpers.DecodeBase64Text("UwBpAGcAbgBzAF8AUwBpAGcAbgBUAG8AUwBpAGcAbgAxADEA"))
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitializeSchema()
-        Me.DataSetName = ""
+        Me.DataSetName = StringHelpers.DecodeBase64Text("QQBzAHQAcgBhAEQAQgA=")
         Me.Prefix = ""
         Me.Namespace = StringHelpers.DecodeBase64Text("aAB0AHQAcAA6AC8ALwB0AGUAbQBwAHUAcgBpAC4AbwByAGcALwBBAHMAdAByAGEARABCAC4AeABzAGQA")
         Me.EnforceConstraints = true
@@ -454,9 +454,9 @@ Partial Public Class AstraDB
         Me.Relations.Add(Me._objectObjectInSignRelation)
         Me._signObjectInSignRelation = New Global.System.Data.DataRelation(StringHelpers.DecodeBase64Text("ewBCADEARgA2AEMAMABEADkALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="), New Global.System.Data.DataColumn() {Me._signsTable.IDSignColumn}, New Global.System.Data.DataColumn() {Me._objectInSignTable.IDSignColumn}, false)
         Me.Relations.Add(Me._signObjectInSignRelation)
-        Me._signSignToSign1Relation = New Global.System.Data.DataRelation("", New Global.System.Data.DataColumn() {Me._signsTable.IDSignColumn}, New Global.System.Data.DataColumn() {Me._signToSignTable.IDSign1Column}, false)
+        Me._signSignToSign1Relation = New Global.System.Data.DataRelation(StringHelpers.DecodeBase64Text("UwBpAGcAbgBzAF8AUwBpAGcAbgBUAG8AUwBpAGcAbgAxAA=="), New Global.System.Data.DataColumn() {Me._signsTable.IDSignColumn}, New Global.System.Data.DataColumn() {Me._signToSignTable.IDSign1Column}, false)
         Me.Relations.Add(Me._signSignToSign1Relation)
-        Me._signSignToSign2Relation = New Global.System.Data.DataRelation("", New Global.System.Data.DataColumn() {Me._signsTable.IDSignColumn}, New Global.System.Data.DataColumn() {Me._signToSignTable.IDSign2Column}, false)
+        Me._signSignToSign2Relation = New Global.System.Data.DataRelation(StringHelpers.DecodeBase64Text("UwBpAGcAbgBzAF8AUwBpAGcAbgBUAG8AUwBpAGcAbgAxADEA"), New Global.System.Data.DataColumn() {Me._signsTable.IDSignColumn}, New Global.System.Data.DataColumn() {Me._signToSignTable.IDSign2Column}, false)
         Me.Relations.Add(Me._signSignToSign2Relation)
     End Sub
     
@@ -494,5 +494,34 @@ Partial Public Class AstraDB
     Private Function IsCaseSensitiveOverride() As Boolean
         Return false
     End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub OnTablesCollectionChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitializeAllTables
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As AstraDB = New AstraDB
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If (Not xs.Contains(dsSchema.TargetNamespace)) Then
+            xs.Add(dsSchema)
+        End If
+        Return type
+    End Function
+    
+    Public Delegate Sub SignsRowChangeEventHandler(ByVal sender As Object, ByVal e As SignsRowChangeEvent)
+    
+    Public Delegate Sub SignToSignRowChangeEventHandler(ByVal sender As Object, ByVal e As SignToSignRowChangeEvent)
+    
+    Public Delegate Sub InterpretationsRowChangeEventHandler(ByVal sender As Object, ByVal e As InterpretationsRowChangeEvent)
 End Class
 End Namespace

@@ -90,7 +90,7 @@ Partial Public Class AstraDB
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub BindColumns()
             Me._idSign1Column = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAFMAaQBnAG4AMQA="))
-            Me._idSign2Column = MyBase.Columns(StringHelpers.DecodeBase64Text(""))
+            Me._idSign2Column = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAFMAaQBnAG4AMgA="))
             Me._descriptionColumn = MyBase.Columns(StringHelpers.DecodeBase64Text("RABlAHMAYwByAGkAcAB0AGkAbwBuAA=="))
         End Sub
         
@@ -98,7 +98,7 @@ Partial Public Class AstraDB
         Private Sub BuildColumns()
             Me._idSign1Column = New Global.System.Data.DataColumn(StringHelpers.DecodeBase64Text("SQBEAFMAaQBnAG4AMQA="), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._idSign1Column)
-            Me._idSign2Column = New Global.System.Data.DataColumn(StringHelpers.DecodeBase64Text(""), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me._idSign2Column = New Global.System.Data.DataColumn(StringHelpers.DecodeBase64Text("SQBEAFMAaQBnAG4AMgA="), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._idSign2Column)
             Me._descriptionColumn = New Global.System.Data.DataColumn(StringHelpers.DecodeBase64Text("RABlAHMAYwByAGkAcAB0AGkAbwBuAA=="), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._descriptionColumn)
@@ -177,12 +177,12 @@ Partial Public Class AstraDB
             any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
             sequence.Items.Add(any2)
             Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute1.Name = StringHelpers.DecodeBase64Text("")
+            attribute1.Name = StringHelpers.DecodeBase64Text("bgBhAG0AZQBzAHAAYQBjAGUA")
             attribute1.FixedValue = ds.Namespace
             type.Attributes.Add(attribute1)
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute2.Name = StringHelpers.DecodeBase64Text("")
-            attribute2.FixedValue = StringHelpers.DecodeBase64Text("")
+            attribute2.Name = StringHelpers.DecodeBase64Text("dABhAGIAbABlAFQAeQBwAGUATgBhAG0AZQA=")
+            attribute2.FixedValue = StringHelpers.DecodeBase64Text("UwBpAGcAbgBUAG8AUwBpAGcAbgBEAGEAdABhAFQAYQBiAGwAZQA=")
             type.Attributes.Add(attribute2)
             type.Particle = sequence
             Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
@@ -278,20 +278,20 @@ Partial Public Class AstraDB
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property SignsRowBySigns_SignToSign1() As SignsRow
             Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations(StringHelpers.DecodeBase64Text(""))),SignsRow)
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations(StringHelpers.DecodeBase64Text("UwBpAGcAbgBzAF8AUwBpAGcAbgBUAG8AUwBpAGcAbgAxAA=="))),SignsRow)
             End Get
             Set
-                Me.SetParentRow(value, Me.Table.ParentRelations(StringHelpers.DecodeBase64Text("")))
+                Me.SetParentRow(value, Me.Table.ParentRelations(StringHelpers.DecodeBase64Text("UwBpAGcAbgBzAF8AUwBpAGcAbgBUAG8AUwBpAGcAbgAxAA==")))
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property SignsRowBySigns_SignToSign11() As SignsRow
             Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations(StringHelpers.DecodeBase64Text(""))),SignsRow)
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations(StringHelpers.DecodeBase64Text("UwBpAGcAbgBzAF8AUwBpAGcAbgBUAG8AUwBpAGcAbgAxADEA"))),SignsRow)
             End Get
             Set
-                Me.SetParentRow(value, Me.Table.ParentRelations(StringHelpers.DecodeBase64Text("")))
+                Me.SetParentRow(value, Me.Table.ParentRelations(StringHelpers.DecodeBase64Text("UwBpAGcAbgBzAF8AUwBpAGcAbgBUAG8AUwBpAGcAbgAxADEA")))
             End Set
         End Property
         
