@@ -589,6 +589,7 @@ Partial Public Class AstraDB
         Public Sub New()
             MyBase.New
             Me.TableName = StringHelpers.DecodeBase64Text("UwBpAGcAbgBUAG8AUwBpAGcAbgA=")
+            Me.Namespace = StringHelpers.DecodeBase64Text("aAB0AHQAcAA6AC8ALwB0AGUAbQBwAHUAcgBpAC4AbwByAGcALwBBAHMAdAByAGEARABCAC4AeABzAGQA")
             Me.BeginInit
             Me.BuildColumns
             Me.EndInit
