@@ -183,9 +183,14 @@ Public Class AstraDBTests
         Dim pair As AstraDB.SignToSignRow = db.SignToSign(0)
         Dim reading As AstraDB.InterpretationsRow = db.Interpretations(0)
         pair.Description = "accanto"
+        reading.Interpretation = "accordo"
         reading.Delete()
+        pair.Delete()
+        sign.Delete()
         Assert.Equal(New Object() {"Signs Add", sign, "Signs Add", sign, "SignToSign Change", pair, "SignToSign Change", pair,
-                                   "Interpretations Delete", reading, "Interpretations Delete", reading}, seen.ToArray())
+                                   "Interpretations Change", reading, "Interpretations Change", reading, "Interpretations Delete", reading,
+                                   "Interpretations Delete", reading, "SignToSign Delete", pair, "SignToSign Delete", pair,
+                                   "Signs Delete", sign, "Signs Delete", sign}, seen.ToArray())
     End Sub
 
     <Fact>
