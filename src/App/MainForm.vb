@@ -29,6 +29,10 @@ Namespace App
 
         Protected Overrides Sub OnFormClosing(ByVal e As System.Windows.Forms.FormClosingEventArgs)
             If m_FileName IsNot Nothing Then
+                ' The cell and the row still being edited in the grid reach the data only once committed.
+                Dim grid As System.Windows.Forms.DataGrid = CType(Me.Controls(0), System.Windows.Forms.DataGrid)
+                grid.Select(grid.CurrentRowIndex)
+                Me.BindingContext(grid.DataSource, grid.DataMember).EndCurrentEdit()
                 m_Data.WriteXml(m_FileName)
             End If
             MyBase.OnFormClosing(e)

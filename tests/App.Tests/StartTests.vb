@@ -9,15 +9,20 @@ Public Class StartTests
         data.Signs.AddSignsRow(aries)
         data.WriteXml(path)
 
-        Dim shown As AstraDB = Nothing
+        Dim shown As String = Nothing
         Dim onIdle As System.EventHandler = Nothing
         onIdle = Sub(sender, e)
                      RemoveHandler System.Windows.Forms.Application.Idle, onIdle
                      Dim form As System.Windows.Forms.Form = System.Windows.Forms.Application.OpenForms(0)
-                     shown = CType(CType(form.Controls(0), System.Windows.Forms.DataGrid).DataSource, AstraDB)
-                     Dim taurus As AstraDB.SignsRow = shown.Signs.NewSignsRow()
-                     taurus.Name = "Toro"
-                     shown.Signs.AddSignsRow(taurus)
+                     Dim grid As System.Windows.Forms.DataGrid = CType(form.Controls(0), System.Windows.Forms.DataGrid)
+                     shown = CType(grid.DataSource, AstraDB).Signs(0).Name
+                     ' The user opens Signs, types a name in the new row and closes the window without leaving the cell.
+                     grid.NavigateTo(0, "Signs")
+                     form.BindingContext(grid.DataSource, grid.DataMember).AddNew()
+                     grid.CurrentCell = New System.Windows.Forms.DataGridCell(1, 1)
+                     Dim editor As System.Windows.Forms.DataGridTextBox = grid.Controls.OfType(Of System.Windows.Forms.DataGridTextBox)().Single(Function(box) box.Visible)
+                     editor.Text = "Toro"
+                     editor.IsInEditOrNavigateMode = False
                      form.Close()
                  End Sub
         AddHandler System.Windows.Forms.Application.Idle, onIdle
@@ -26,7 +31,7 @@ Public Class StartTests
         ui.Start()
         Assert.True(ui.Join(60000))
 
-        Assert.Equal("Ariete", shown.Signs(0).Name)
+        Assert.Equal("Ariete", shown)
         Dim written As New AstraDB
         written.ReadXml(path)
         Assert.Equal(2, written.Signs.Count)
