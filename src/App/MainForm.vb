@@ -29,10 +29,16 @@ Namespace App
 
         Protected Overrides Sub OnFormClosing(ByVal e As System.Windows.Forms.FormClosingEventArgs)
             If m_FileName IsNot Nothing Then
-                ' The cell and the row still being edited in the grid reach the data only once committed.
+                ' The cell and the row still being edited in the grid reach the data only once committed;
+                ' a row that breaks a rule of the data set stays out, and the rest is written.
                 Dim grid As System.Windows.Forms.DataGrid = CType(Me.Controls(0), System.Windows.Forms.DataGrid)
+                Dim rows As System.Windows.Forms.BindingManagerBase = Me.BindingContext(grid.DataSource, grid.DataMember)
                 grid.Select(grid.CurrentRowIndex)
-                Me.BindingContext(grid.DataSource, grid.DataMember).EndCurrentEdit()
+                Try
+                    rows.EndCurrentEdit()
+                Catch ex As System.Data.DataException
+                    rows.CancelCurrentEdit()
+                End Try
                 m_Data.WriteXml(m_FileName)
             End If
             MyBase.OnFormClosing(e)

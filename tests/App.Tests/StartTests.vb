@@ -1,28 +1,12 @@
 Public Class StartTests
 
-    <Fact>
-    Public Sub StartShowsTheFileRowsAndWritesThemBackOnClosing()
-        Dim path As String = System.IO.Path.GetTempFileName()
-        Dim data As New AstraDB
-        Dim aries As AstraDB.SignsRow = data.Signs.NewSignsRow()
-        aries.Name = "Ariete"
-        data.Signs.AddSignsRow(aries)
-        data.WriteXml(path)
-
-        Dim shown As String = Nothing
+    ''' <summary>Starts the program on the file, lets the user act in its window once it is idle, closes it and waits for the program to end.</summary>
+    Private Shared Sub RunTheProgram(ByVal path As String, ByVal user As Action(Of System.Windows.Forms.DataGrid))
         Dim onIdle As System.EventHandler = Nothing
         onIdle = Sub(sender, e)
                      RemoveHandler System.Windows.Forms.Application.Idle, onIdle
                      Dim form As System.Windows.Forms.Form = System.Windows.Forms.Application.OpenForms(0)
-                     Dim grid As System.Windows.Forms.DataGrid = CType(form.Controls(0), System.Windows.Forms.DataGrid)
-                     shown = CType(grid.DataSource, AstraDB).Signs(0).Name
-                     ' The user opens Signs, types a name in the new row and closes the window without leaving the cell.
-                     grid.NavigateTo(0, "Signs")
-                     form.BindingContext(grid.DataSource, grid.DataMember).AddNew()
-                     grid.CurrentCell = New System.Windows.Forms.DataGridCell(1, 1)
-                     Dim editor As System.Windows.Forms.DataGridTextBox = grid.Controls.OfType(Of System.Windows.Forms.DataGridTextBox)().Single(Function(box) box.Visible)
-                     editor.Text = "Toro"
-                     editor.IsInEditOrNavigateMode = False
+                     user(CType(form.Controls(0), System.Windows.Forms.DataGrid))
                      form.Close()
                  End Sub
         AddHandler System.Windows.Forms.Application.Idle, onIdle
@@ -30,12 +14,56 @@ Public Class StartTests
         ui.SetApartmentState(System.Threading.ApartmentState.STA)
         ui.Start()
         Assert.True(ui.Join(60000))
+    End Sub
+
+    ''' <summary>The user opens a table, starts a new row and types text in one of its cells without leaving it.</summary>
+    Private Shared Sub TypeInANewRow(ByVal grid As System.Windows.Forms.DataGrid, ByVal table As String, ByVal column As Integer, ByVal text As String)
+        grid.NavigateTo(0, table)
+        grid.BindingContext(grid.DataSource, grid.DataMember).AddNew()
+        grid.CurrentCell = New System.Windows.Forms.DataGridCell(grid.CurrentRowIndex, column)
+        Dim editor As System.Windows.Forms.DataGridTextBox = grid.Controls.OfType(Of System.Windows.Forms.DataGridTextBox)().Single(Function(box) box.Visible)
+        editor.Text = text
+        editor.IsInEditOrNavigateMode = False
+    End Sub
+
+    Private Shared Function FileWithOneSign() As String
+        Dim path As String = System.IO.Path.GetTempFileName()
+        Dim data As New AstraDB
+        Dim aries As AstraDB.SignsRow = data.Signs.NewSignsRow()
+        aries.Name = "Ariete"
+        data.Signs.AddSignsRow(aries)
+        data.WriteXml(path)
+        Return path
+    End Function
+
+    <Fact>
+    Public Sub StartShowsTheFileRowsAndWritesThemBackOnClosing()
+        Dim path As String = FileWithOneSign()
+        Dim shown As String = Nothing
+        RunTheProgram(path, Sub(grid)
+                                shown = CType(grid.DataSource, AstraDB).Signs(0).Name
+                                TypeInANewRow(grid, "Signs", 1, "Toro")
+                            End Sub)
 
         Assert.Equal("Ariete", shown)
         Dim written As New AstraDB
         written.ReadXml(path)
         Assert.Equal(2, written.Signs.Count)
         Assert.Equal("Toro", written.Signs(1).Name)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingLeavesOutANewRowThatBreaksARuleAndWritesTheRest()
+        Dim path As String = FileWithOneSign()
+        RunTheProgram(path, Sub(grid)
+                                CType(grid.DataSource, AstraDB).Signs(0).Name = "Toro"
+                                TypeInANewRow(grid, "SignToSign", 2, "senza segni")
+                            End Sub)
+
+        Dim written As New AstraDB
+        written.ReadXml(path)
+        Assert.Equal("Toro", written.Signs(0).Name)
+        Assert.Equal(0, written.SignToSign.Count)
     End Sub
 
 End Class
