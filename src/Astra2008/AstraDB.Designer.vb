@@ -345,7 +345,7 @@ Partial Public Class AstraDB
         Me._houseInSignTable = CType(MyBase.Tables("HouseInSign"),HouseInSignDataTable)
         If (initTable = true) Then
             If (Not (Me._houseInSignTable) Is Nothing) Then
-                Me._houseInSignTable.InitVars
+                Me._houseInSignTable.BindColumns
             End If
         End If
         Me._interpretationsTable = CType(MyBase.Tables(StringHelpers.DecodeBase64Text("SQBuAHQAZQByAHAAcgBlAHQAYQB0AGkAbwBuAHMA")),InterpretationsDataTable)
@@ -357,13 +357,13 @@ Partial Public Class AstraDB
         Me._objectsTable = CType(MyBase.Tables("Objects"),ObjectsDataTable)
         If (initTable = true) Then
             If (Not (Me._objectsTable) Is Nothing) Then
-                Me._objectsTable.InitVars
+                Me._objectsTable.BindColumns
             End If
         End If
         Me._aspectsTable = CType(MyBase.Tables(StringHelpers.DecodeBase64Text("QQBzAHAAZQBjAHQAcwA=")),AspectsDataTable)
         If (initTable = true) Then
             If (Not (Me._aspectsTable) Is Nothing) Then
-                Me._aspectsTable.InitVars
+                Me._aspectsTable.BindColumns
             End If
         End If
         Me._housesTable = CType(MyBase.Tables(StringHelpers.DecodeBase64Text("SABvAHUAcwBlAHMA")),HousesDataTable)
@@ -375,19 +375,19 @@ Partial Public Class AstraDB
         Me._objectInHouseTable = CType(MyBase.Tables(StringHelpers.DecodeBase64Text("TwBiAGoAZQBjAHQASQBuAEgAbwB1AHMAZQA=")),ObjectInHouseDataTable)
         If (initTable = true) Then
             If (Not (Me._objectInHouseTable) Is Nothing) Then
-                Me._objectInHouseTable.InitVars
+                Me._objectInHouseTable.BindColumns
             End If
         End If
         Me._objectInSignTable = CType(MyBase.Tables(StringHelpers.DecodeBase64Text("TwBiAGoAZQBjAHQASQBuAFMAaQBnAG4A")),ObjectInSignDataTable)
         If (initTable = true) Then
             If (Not (Me._objectInSignTable) Is Nothing) Then
-                Me._objectInSignTable.InitVars
+                Me._objectInSignTable.BindColumns
             End If
         End If
         Me._myHeadersTable = CType(MyBase.Tables(StringHelpers.DecodeBase64Text("TQB5AEgAZQBhAGQAZQByAHMA")),MyHeadersDataTable)
         If (initTable = true) Then
             If (Not (Me._myHeadersTable) Is Nothing) Then
-                Me._myHeadersTable.InitVars
+                Me._myHeadersTable.BindColumns
             End If
         End If
         Me._signToSignTable = CType(MyBase.Tables("SignToSign"),SignToSignDataTable)

@@ -91,7 +91,7 @@ Partial Public Class AstraDB
             Me.TableName = StringHelpers.DecodeBase64Text("SQBuAHQAZQByAHAAcgBlAHQAYQB0AGkAbwBuAHMA")
             Me.Namespace = StringHelpers.DecodeBase64Text("aAB0AHQAcAA6AC8ALwB0AGUAbQBwAHUAcgBpAC4AbwByAGcALwBBAHMAdAByAGEARABCAC4AeABzAGQA")
             Me.BeginInit()
-            Me.InitializeColumns()
+            Me.InitColumns()
             Me.EndInit()
         End Sub
 
@@ -238,7 +238,7 @@ Partial Public Class AstraDB
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
-         Private Sub InitializeColumns()
+         Private Sub InitColumns()
             Me._idObject1Store = New Global.System.Data.DataColumn(StringHelpers.DecodeBase64Text("SQBEAE8AYgBqAGUAYwB0ADEA"), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._idObject1Store)
             Me._idObject2Store = New Global.System.Data.DataColumn(StringHelpers.DecodeBase64Text("SQBEAE8AYgBqAGUAYwB0ADIA"), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)

@@ -41,7 +41,7 @@ Partial Public Class AstraDB
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitVars()
+        Friend Sub BindColumns()
             Me._idSignColumn = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAFMAaQBnAG4A"))
             Me._idHouseColumn = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAEgAbwB1AHMAZQA="))
         End Sub
@@ -98,7 +98,7 @@ Partial Public Class AstraDB
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitVars()
+        Friend Sub BindColumns()
             Me._idObjectColumn = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAE8AYgBqAGUAYwB0AA=="))
         End Sub
         
@@ -154,7 +154,7 @@ Partial Public Class AstraDB
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitVars()
+        Friend Sub BindColumns()
             Me._idAspectColumn = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAEEAcwBwAGUAYwB0AA=="))
         End Sub
         
@@ -276,7 +276,7 @@ Partial Public Class AstraDB
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitVars()
+        Friend Sub BindColumns()
             Me._idObjectColumn = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAE8AYgBqAGUAYwB0AA=="))
             Me._idHouseColumn = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAEgAbwB1AHMAZQA="))
         End Sub
@@ -343,7 +343,7 @@ Partial Public Class AstraDB
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitVars()
+        Friend Sub BindColumns()
             Me._idObjectColumn = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAE8AYgBqAGUAYwB0AA=="))
             Me._idSignColumn = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAFMAaQBnAG4A"))
         End Sub
@@ -389,7 +389,7 @@ Partial Public Class AstraDB
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitVars()
+        Friend Sub BindColumns()
             Me._idCol = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAE8AYgBqAGUAYwB0ADEA"))
             Me._idObject2Column = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAE8AYgBqAGUAYwB0ADIA"))
             Me._idThirdColumn = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAEEAcwBwAGUAYwB0AA=="))

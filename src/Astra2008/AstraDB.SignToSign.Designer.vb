@@ -95,7 +95,7 @@ Partial Public Class AstraDB
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub BuildColumns()
+        Private Sub InitColumns()
             Me._idSign1Column = New Global.System.Data.DataColumn(StringHelpers.DecodeBase64Text("SQBEAFMAaQBnAG4AMQA="), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._idSign1Column)
             Me._idSign2Column = New Global.System.Data.DataColumn(StringHelpers.DecodeBase64Text("SQBEAFMAaQBnAG4AMgA="), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)

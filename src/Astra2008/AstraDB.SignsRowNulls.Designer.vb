@@ -591,7 +591,7 @@ Partial Public Class AstraDB
             Me.TableName = StringHelpers.DecodeBase64Text("UwBpAGcAbgBUAG8AUwBpAGcAbgA=")
             Me.Namespace = StringHelpers.DecodeBase64Text("aAB0AHQAcAA6AC8ALwB0AGUAbQBwAHUAcgBpAC4AbwByAGcALwBBAHMAdAByAGEARABCAC4AeABzAGQA")
             Me.BeginInit
-            Me.BuildColumns
+            Me.InitColumns
             Me.EndInit
         End Sub
         
