@@ -552,11 +552,11 @@ Partial Public Class AstraDB
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
 
-        Private _idCol As Global.System.Data.DataColumn
+        Private _idObject1Column As Global.System.Data.DataColumn
 
         Private _idObject2Column As Global.System.Data.DataColumn
 
-        Private _idThirdColumn As Global.System.Data.DataColumn
+        Private _idAspectColumn As Global.System.Data.DataColumn
 
         Private _typeColumn As Global.System.Data.DataColumn
 

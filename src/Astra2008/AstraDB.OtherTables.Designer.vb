@@ -381,18 +381,18 @@ Partial Public Class AstraDB
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitColumns()
-            Me._idCol = MyBase.Columns.Add(StringHelpers.DecodeBase64Text("SQBEAE8AYgBqAGUAYwB0ADEA"), GetType(Integer))
+            Me._idObject1Column = MyBase.Columns.Add(StringHelpers.DecodeBase64Text("SQBEAE8AYgBqAGUAYwB0ADEA"), GetType(Integer))
             Me._idObject2Column = MyBase.Columns.Add(StringHelpers.DecodeBase64Text("SQBEAE8AYgBqAGUAYwB0ADIA"), GetType(Integer))
-            Me._idThirdColumn = MyBase.Columns.Add(StringHelpers.DecodeBase64Text("SQBEAEEAcwBwAGUAYwB0AA=="), GetType(Integer))
+            Me._idAspectColumn = MyBase.Columns.Add(StringHelpers.DecodeBase64Text("SQBEAEEAcwBwAGUAYwB0AA=="), GetType(Integer))
             Me._typeColumn = MyBase.Columns.Add(StringHelpers.DecodeBase64Text("VAB5AHAAZQA="), GetType(Byte))
             Me._argumentColumn = MyBase.Columns.Add(My.Resources.ARGUMENT, GetType(Integer))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub BindColumns()
-            Me._idCol = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAE8AYgBqAGUAYwB0ADEA"))
+            Me._idObject1Column = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAE8AYgBqAGUAYwB0ADEA"))
             Me._idObject2Column = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAE8AYgBqAGUAYwB0ADIA"))
-            Me._idThirdColumn = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAEEAcwBwAGUAYwB0AA=="))
+            Me._idAspectColumn = MyBase.Columns(StringHelpers.DecodeBase64Text("SQBEAEEAcwBwAGUAYwB0AA=="))
             Me._typeColumn = MyBase.Columns(StringHelpers.DecodeBase64Text("VAB5AHAAZQA="))
             Me._argumentColumn = MyBase.Columns(My.Resources.ARGUMENT)
         End Sub
