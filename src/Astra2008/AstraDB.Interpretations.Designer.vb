@@ -328,11 +328,11 @@ Partial Public Class AstraDB
             any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
             sequence.Items.Add(any2)
             Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute1.Name = My.Resources.PICKER_NAMESPACE
+            attribute1.Name = My.Resources.NAMESPACE_ATTRIBUTE
             attribute1.FixedValue = ds.Namespace
             type.Attributes.Add(attribute1)
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute2.Name = My.Resources.PICKER_TYPE_NAME
+            attribute2.Name = My.Resources.TABLE_TYPE_NAME_ATTRIBUTE
             attribute2.FixedValue = StringHelpers.DecodeBase64Text("SQBuAHQAZQByAHAAcgBlAHQAYQB0AGkAbwBuAHMARABhAHQAYQBUAGEAYgBsAGUA")
             type.Attributes.Add(attribute2)
             type.Particle = sequence

@@ -23,15 +23,15 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property PICKER_NAMESPACE() As String
+        Friend ReadOnly Property NAMESPACE_ATTRIBUTE() As String
             Get
-                Return ResourceManager.GetString("PICKER_NAMESPACE")
+                Return ResourceManager.GetString("NAMESPACE_ATTRIBUTE")
             End Get
         End Property
 
-        Friend ReadOnly Property PICKER_TYPE_NAME() As String
+        Friend ReadOnly Property TABLE_TYPE_NAME_ATTRIBUTE() As String
             Get
-                Return ResourceManager.GetString("PICKER_TYPE_NAME")
+                Return ResourceManager.GetString("TABLE_TYPE_NAME_ATTRIBUTE")
             End Get
         End Property
     End Module
