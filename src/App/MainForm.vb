@@ -30,12 +30,21 @@ Namespace App
         Protected Overrides Sub OnFormClosing(ByVal e As System.Windows.Forms.FormClosingEventArgs)
             If m_FileName IsNot Nothing Then
                 ' The cell and the row still being edited in the grid reach the data only once committed;
-                ' a row that breaks a rule of the data set stays out, and the rest is written.
+                ' a new row that nothing was typed into (the grid starts one as soon as the cursor enters it,
+                ' with the parent's key where a relation lists it) and a row that breaks a rule of the data set
+                ' stay out, and the rest is written.
                 Dim grid As System.Windows.Forms.DataGrid = CType(Me.Controls(0), System.Windows.Forms.DataGrid)
                 Dim rows As System.Windows.Forms.BindingManagerBase = Me.BindingContext(grid.DataSource, grid.DataMember)
+                Dim member As String = grid.DataMember.Substring(grid.DataMember.LastIndexOf("."c) + 1)
+                Dim keys As System.Data.DataColumn() = If(m_Data.Relations.Contains(member), m_Data.Relations(member).ChildColumns, New System.Data.DataColumn() {})
+                Dim row As System.Data.DataRowView = If(rows.Position < 0, Nothing, TryCast(rows.Current, System.Data.DataRowView))
                 grid.Select(grid.CurrentRowIndex)
                 Try
-                    rows.EndCurrentEdit()
+                    If row IsNot Nothing AndAlso row.IsNew AndAlso row.Row.Table.Columns.Cast(Of System.Data.DataColumn)().All(Function(column) column.AutoIncrement OrElse keys.Contains(column) OrElse row.Row.IsNull(column)) Then
+                        rows.CancelCurrentEdit()
+                    Else
+                        rows.EndCurrentEdit()
+                    End If
                 Catch ex As System.Data.DataException
                     rows.CancelCurrentEdit()
                 End Try

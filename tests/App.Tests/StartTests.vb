@@ -53,6 +53,19 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ClosingLeavesOutANewRowThatNothingWasTypedInto()
+        Dim path As String = FileWithOneSign()
+        RunTheProgram(path, Sub(grid)
+                                grid.NavigateTo(0, "Signs")
+                                grid.BindingContext(grid.DataSource, grid.DataMember).AddNew()
+                            End Sub)
+
+        Dim written As New AstraDB
+        written.ReadXml(path)
+        Assert.Equal(1, written.Signs.Count)
+    End Sub
+
+    <Fact>
     Public Sub ClosingLeavesOutANewRowThatBreaksARuleAndWritesTheRest()
         Dim path As String = FileWithOneSign()
         RunTheProgram(path, Sub(grid)
