@@ -16,10 +16,15 @@ Public Class StartTests
         Assert.True(ui.Join(60000))
     End Sub
 
-    ''' <summary>The user opens a table, starts a new row and types text in one of its cells without leaving it.</summary>
-    Private Shared Sub TypeInANewRow(ByVal grid As System.Windows.Forms.DataGrid, ByVal table As String, ByVal column As Integer, ByVal text As String)
+    ''' <summary>The user opens a table and starts a new row, as the grid does when the cursor enters it.</summary>
+    Private Shared Sub StartANewRow(ByVal grid As System.Windows.Forms.DataGrid, ByVal table As String)
         grid.NavigateTo(0, table)
         grid.BindingContext(grid.DataSource, grid.DataMember).AddNew()
+    End Sub
+
+    ''' <summary>The user opens a table, starts a new row and types text in one of its cells without leaving it.</summary>
+    Private Shared Sub TypeInANewRow(ByVal grid As System.Windows.Forms.DataGrid, ByVal table As String, ByVal column As Integer, ByVal text As String)
+        StartANewRow(grid, table)
         grid.CurrentCell = New System.Windows.Forms.DataGridCell(grid.CurrentRowIndex, column)
         Dim editor As System.Windows.Forms.DataGridTextBox = grid.Controls.OfType(Of System.Windows.Forms.DataGridTextBox)().Single(Function(box) box.Visible)
         editor.Text = text
@@ -55,10 +60,7 @@ Public Class StartTests
     <Fact>
     Public Sub ClosingLeavesOutANewRowThatNothingWasTypedInto()
         Dim path As String = FileWithOneSign()
-        RunTheProgram(path, Sub(grid)
-                                grid.NavigateTo(0, "Signs")
-                                grid.BindingContext(grid.DataSource, grid.DataMember).AddNew()
-                            End Sub)
+        RunTheProgram(path, Sub(grid) StartANewRow(grid, "Signs"))
 
         Dim written As New AstraDB
         written.ReadXml(path)
